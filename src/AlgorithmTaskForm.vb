@@ -38,7 +38,7 @@ Public Class AlgorithmTaskForm
         Else
             MainForm.ball(4) = 0
         End If
-        res.Show()
+        ResultForm.Show()
         Me.Hide()
     End Sub
 

@@ -58,7 +58,7 @@ Public Class MainForm
 
         End If
 
-        z2.Show()
+        TaskTwoForm.Show()
 
         Me.Hide()
     End Sub

@@ -49,7 +49,7 @@ Public Class TaskThreeForm
         ' A correct answer adds one point to MainForm.Score and sets ball(3) to 1. The form then
         ' hides with no second try.
         If AnswerBox.Value = ExpectedDigit Then MainForm.Score += 1 : MainForm.ball(3) = 1 Else MainForm.ball(3) = 0
-        z4.Show() : Me.Hide()
+        AlgorithmTaskForm.Show() : Me.Hide()
 
     End Sub
 End Class
