@@ -2,7 +2,7 @@ Public Class AlgorithmTaskForm
     Public FirstNumber, SecondNumber, ComputedC, ComputedD, ComputedF, Offset, Answer, Tally, Score As Integer
     Dim RandomGenerator As New Random
     Public _taskText, StatusText, PartOneText, PartTwoText, PartThreeText As String
-    Private Sub z4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AlgorithmTaskForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The upper bound is exclusive: a and b fall in 3333..5554, Offset in 3..6.
         FirstNumber = RandomGenerator.Next(3333, 5555)
         SecondNumber = RandomGenerator.Next(3333, 5555)
