@@ -24,7 +24,7 @@ Partial Class MainForm
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.NameBox = New System.Windows.Forms.TextBox()
-        Me.ResultLabel = New System.Windows.Forms.Label()
+        Me.TaskLabel = New System.Windows.Forms.Label()
         Me.AnswerBox = New System.Windows.Forms.NumericUpDown()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         CType(Me.AnswerBox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -40,16 +40,16 @@ Partial Class MainForm
         Me.NameBox.TabIndex = 0
         Me.NameBox.Text = "Введите Фамилию, Имя, Класс:"
         '
-        'ResultLabel
+        'TaskLabel
         '
-        Me.ResultLabel.AutoSize = True
-        Me.ResultLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ResultLabel.Font = New System.Drawing.Font("Times New Roman", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.ResultLabel.Location = New System.Drawing.Point(12, 72)
-        Me.ResultLabel.Name = "ResultLabel"
-        Me.ResultLabel.Size = New System.Drawing.Size(95, 31)
-        Me.ResultLabel.TabIndex = 1
-        Me.ResultLabel.Text = "Label1"
+        Me.TaskLabel.AutoSize = True
+        Me.TaskLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.TaskLabel.Font = New System.Drawing.Font("Times New Roman", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.TaskLabel.Location = New System.Drawing.Point(12, 72)
+        Me.TaskLabel.Name = "TaskLabel"
+        Me.TaskLabel.Size = New System.Drawing.Size(95, 31)
+        Me.TaskLabel.TabIndex = 1
+        Me.TaskLabel.Text = "Label1"
         '
         'AnswerBox
         '
@@ -83,7 +83,7 @@ Partial Class MainForm
         Me.ClientSize = New System.Drawing.Size(612, 403)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.AnswerBox)
-        Me.Controls.Add(Me.ResultLabel)
+        Me.Controls.Add(Me.TaskLabel)
         Me.Controls.Add(Me.NameBox)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -98,7 +98,7 @@ Partial Class MainForm
 
     End Sub
     Friend WithEvents NameBox As System.Windows.Forms.TextBox
-    Friend WithEvents ResultLabel As System.Windows.Forms.Label
+    Friend WithEvents TaskLabel As System.Windows.Forms.Label
     Friend WithEvents AnswerBox As System.Windows.Forms.NumericUpDown
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 

@@ -44,9 +44,9 @@ Public Class MainForm
         Answer = 3 * SumCD - Multiplier * Thousands
 
 
-        ResultLabel.Text = Message
+        TaskLabel.Text = Message
 
-        Width = ResultLabel.Width + 50
+        Width = TaskLabel.Width + 50
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click

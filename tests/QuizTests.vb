@@ -61,7 +61,7 @@ Public Class QuizTests
         Dim all = FreshForms()
         Dim form = all.MainForm
         form.Show()
-        Dim text = form.ResultLabel.Text
+        Dim text = form.TaskLabel.Text
         Dim a = Number(text, "a:=(\d+);"), b = Number(text, "b:=(\d+);"), m = Number(text, "h:=3\*f-(\d+)\*c;")
         Dim c = a \ 1000, f = c + b Mod 100
         AnswerAndCheck(all, 1, form, form.AnswerBox, form.PictureBox1, 3 * f - m * c, correct, all.TaskTwoForm)
